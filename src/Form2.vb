@@ -13,8 +13,8 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Dim DosyaYolu As String = "c:\data"
-        Dim DosyaAdi As String = DosyaYolu & "\yazdir.txt"
+        Dim DosyaYolu As String = "c:/data"
+        Dim DosyaAdi As String = DosyaYolu & "/yazdir.txt"
         If Dir(DosyaYolu, FileAttribute.Directory) = "" Then
             MkDir(DosyaYolu)
         End If
@@ -32,7 +32,7 @@ Partial Public Class Form2
 
         Dim yaz As String
         Dim sorg As Integer
-        Dim alan As String = "c:\data\yazdir.txt"
+        Dim alan As String = "c:/data/yazdir.txt"
         If System.IO.File.Exists(alan) Then
             FileOpen(1, alan, OpenMode.Input)
             yaz = LineInput(1)
