@@ -12,6 +12,8 @@ Public Class AramaTest
                      Kaydet(f, "b", "110101001000101011", 1, "ZZ9")
                      Kaydet(f, "c", "110101001000101011", 1, "AB12")
                      Kaydet(f, "d", "110101001000101011", 1, "AB123")
+                     ' Lines without "$", or without a "%" after it, match nothing.
+                     File.WriteAllText("c:/data/1999/notlar.txt", "yabancı satır" & vbLf & "x$AB12" & vbLf)
 
                      f.TextBox1.Text = "AB12"
                      Dim bulunan As String() = Nothing

@@ -28,13 +28,16 @@ Public Class KayitTest
     Public Sub Kayit_numaralari_ilk_bos_satirda_biter()
         Calistir(Sub()
                      Directory.CreateDirectory("c:/data/1999")
-                     File.WriteAllText("c:/data/1999/01.txt", "x$A%Bt:" & vbLf & "x$B%Bt:" & vbLf & vbLf & "x$C%Bt:" & vbLf)
+                     File.WriteAllText("c:/data/1999/01.txt", "x$A%Bt:" & vbLf & "x$B%Bt:" & vbLf & "yabancı satır" & vbLf & vbLf & "x$C%Bt:" & vbLf)
                      File.WriteAllText("c:/data/1999/02.txt", "")
                      Dim f As SoftWIREWinApp19.Form1 = Ac()
                      f.ComboBox3.SelectedIndex = 0
                      Assert.Equal(New String() {"01", "02"}, f.ComboBox4.Items.Cast(Of String)().OrderBy(Function(s) s).ToArray())
                      f.ComboBox4.SelectedItem = "01"
-                     Assert.Equal(2, f.ComboBox5.Items.Count)
+                     Assert.Equal(3, f.ComboBox5.Items.Count)
+                     ' A line that is no record shows no serial.
+                     f.ComboBox5.SelectedIndex = 2
+                     Assert.Equal("", f.TextBox1.Text)
                      f.ComboBox4.SelectedItem = "02"
                      Assert.Equal(0, f.ComboBox5.Items.Count)
                  End Sub)
