@@ -19,7 +19,7 @@ Partial Public Class Form2
             MkDir(DosyaYolu)
         End If
         FileOpen(1, DosyaAdi, OpenMode.Output)
-        ' Both headings go on one line joined by ';', so the first heading must not contain ';'.
+        ' Both headings go on one line joined by ';', so the second heading must not contain ';'.
         Dim yaz As String = TextBox1.Text & ";" & TextBox2.Text
         PrintLine(1, yaz)
         FileClose(1)
@@ -39,8 +39,9 @@ Partial Public Class Form2
             FileClose(1)
         Else : Exit Sub
         End If
-        For sorg = 1 To yaz.Length
-            ' Splits at the first ';': "AB;CD" gives sorg 3, so the boxes get "AB" and "CD".
+        For sorg = yaz.Length To 1 Step -1
+            ' Splits at the last ';', so the first heading may hold ';': "A;B;CD" gives sorg 4,
+            ' and the boxes get "A;B" and "CD".
             ' Without a ';', both boxes stay empty.
             If Mid(yaz, sorg, 1) = ";" Then
                 TextBox1.Text = Mid(yaz, 1, sorg - 1)
