@@ -1,5 +1,7 @@
 Imports System.Windows.Forms
 Imports SoftWIRE
+Imports SoftWIRE.ISoftWIRE
+Imports SoftWIRE.Description
 Partial Public Class Form1
 
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,0 @@
-Imports SoftWIRE.ISoftWIRE
-Imports SoftWIRE.Description
-
-Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
-End Class
