@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub printtext(ByVal sender As System.Object, ByVal ev As PrintPageEventArgs)
 
-        Dim a, ua, ub, uc As Integer
+        Dim a As Integer
         Dim kalem1 As New Pen(Color.Gray)
         Dim stg As String
         ' When tarih is empty, stg stays Nothing and "&" treats it as "", so only the "Tarih /
