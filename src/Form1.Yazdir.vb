@@ -4,11 +4,6 @@ Partial Public Class Form1
 
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-
 #Region "PRiNT INVOIC"
 
     ''' <summary>
